@@ -1,0 +1,64 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents cmbPort As System.Windows.Forms.ComboBox
+    Friend WithEvents btnConnect As System.Windows.Forms.Button
+    Friend WithEvents btnDisconnect As System.Windows.Forms.Button
+    Friend WithEvents Text_FLOW1 As System.Windows.Forms.TextBox
+    Friend WithEvents Text_FLOW2 As System.Windows.Forms.TextBox
+    Friend WithEvents Text_FLOW3 As System.Windows.Forms.TextBox
+    Friend WithEvents Text_FLOW4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents BunifuProgressBarFlow1 As Bunifu.Framework.UI.BunifuProgressBar
+    Friend WithEvents BunifuProgressBarFlow2 As Bunifu.Framework.UI.BunifuProgressBar
+    Friend WithEvents BunifuProgressBarFlow3 As Bunifu.Framework.UI.BunifuProgressBar
+    Friend WithEvents BunifuProgressBarFlow4 As Bunifu.Framework.UI.BunifuProgressBar
+    Friend WithEvents Panel_control As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents BunifuGaugeP2 As Bunifu.Framework.UI.BunifuGauge
+    Friend WithEvents TrackBarP2 As System.Windows.Forms.TrackBar
+    Friend WithEvents BunifuGaugeP1 As Bunifu.Framework.UI.BunifuGauge
+    Friend WithEvents TrackBarP1 As System.Windows.Forms.TrackBar
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents BunifuGaugeV3 As Bunifu.Framework.UI.BunifuGauge
+    Friend WithEvents TrackBarV3 As System.Windows.Forms.TrackBar
+    Friend WithEvents BunifuGaugeV2 As Bunifu.Framework.UI.BunifuGauge
+    Friend WithEvents TrackBarV2 As System.Windows.Forms.TrackBar
+    Friend WithEvents BunifuGaugeV1 As Bunifu.Framework.UI.BunifuGauge
+    Friend WithEvents TrackBarV1 As System.Windows.Forms.TrackBar
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Buttonoff2 As System.Windows.Forms.Button
+    Friend WithEvents Buttonoff1 As System.Windows.Forms.Button
+    Friend WithEvents Button_valve3_dec As System.Windows.Forms.Button
+    Friend WithEvents Button_valve3_inc As System.Windows.Forms.Button
+    Friend WithEvents Button_valve2_dec As System.Windows.Forms.Button
+    Friend WithEvents Button_valve2_inc As System.Windows.Forms.Button
+    Friend WithEvents Button_valve1_dec As System.Windows.Forms.Button
+    Friend WithEvents Button_valve1_inc As System.Windows.Forms.Button
+    Friend WithEvents Button_pump2_dec As System.Windows.Forms.Button
+    Friend WithEvents Button_pump2_inc As System.Windows.Forms.Button
+    Friend WithEvents Button_pump1_dec As System.Windows.Forms.Button
+    Friend WithEvents Button_pump1_inc As System.Windows.Forms.Button
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+
+End Class
