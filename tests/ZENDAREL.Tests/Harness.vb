@@ -1,0 +1,32 @@
+Imports System.Reflection
+
+' One form at a time: Windows Forms under Mono wants its controls made and used in turn.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>Makes Form1 as the program does, with the settings kept apart from the user's own.</summary>
+Friend Module Harness
+
+    Sub New()
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Path.GetTempPath(), "zendarel-tests-" & Process.GetCurrentProcess().Id))
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Path.GetTempPath(), "zendarel-tests-" & Process.GetCurrentProcess().Id))
+    End Sub
+
+    ''' <summary>A new Form1, shown, so that its Load has run.</summary>
+    Function ShowForm1() As ZENDAREL.Form1
+        Dim form As New ZENDAREL.Form1()
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    ReadOnly Property Settings As ZENDAREL.My.MySettings
+        Get
+            Return ZENDAREL.My.MySettings.Default
+        End Get
+    End Property
+
+    ''' <summary>Calls a protected or private member, as the framework does when it raises an event.</summary>
+    Function CallHidden(target As Object, name As String, ParamArray args As Object()) As Object
+        Return target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, args)
+    End Function
+End Module
