@@ -290,6 +290,16 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
+    ''' Lists the ports again, as Form1_Load does. The typed port name is left as it is.
+    ''' </summary>
+    Private Sub Button_refresh_Click(sender As Object, e As EventArgs) Handles Button_refresh.Click
+        myPort = IO.Ports.SerialPort.GetPortNames()
+        cmbPort.Items.Clear()
+        For i As Integer = 0 To UBound(myPort)
+            cmbPort.Items.Add(myPort(i))
+        Next
+    End Sub
+    ''' <summary>
     ''' Runs on a worker thread that SerialPort raises the event on, not the UI thread. It splits
     ''' the byte stream into frames using a start character and an end mark, keeping the bytes in
     ''' rev_buff.
