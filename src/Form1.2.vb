@@ -165,6 +165,7 @@ Partial Public Class Form1
 
     Private Sub Button_stop_record_Click(sender As Object, e As EventArgs) Handles Button_stop_record.Click
         Label_REC.Visible = False
+        recording = False
 
         TimerREC.Enabled = False
         TimerREC_DELAY.Enabled = False
@@ -178,9 +179,10 @@ Partial Public Class Form1
         ' Text_time_rec must hold a whole number; Parse throws on empty or non-numeric text.
         rec_delay = Int32.Parse(Text_time_rec.Text)
 
-        ' Label_REC.Visible acts as the recording flag: the clock tick logs only while it is
-        ' shown, and Stop hides it.
-        If Label_REC.Visible = True Then
+        ' recording is the flag: the clock tick logs only while it is set, and Stop clears it.
+        ' Label_REC.Visible cannot serve, since it reads False while the Control screen is hidden.
+        recording = True
+        If recording Then
             ' A Windows Forms Timer rejects an Interval below 1, so rec_delay must be at least 1.
             TimerREC_DELAY.Interval = rec_delay
             Label_REC.ForeColor = Color.Red
@@ -220,7 +222,7 @@ Partial Public Class Form1
         Dim fomat1 As String = "ddd/d/MM/yyyy HH:mm:ss"
         Label_time.Text = mydate.ToString(fomat1)
 
-        If Label_REC.Visible = True Then
+        If recording Then
             ' The display timer can tick more than once per second, so the count advances only
             ' when the clock's second changes.
             If (sec_test <> myTime.Second) Then

@@ -151,6 +151,7 @@ Partial Public Class Form1
     ''' </summary>
     Dim rec_delay As Integer
     Dim rec_delay_count As Integer
+    Dim recording As Boolean
 
 #End Region
 

@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Runtime.ExceptionServices
 
 ' One form at a time: Windows Forms under Mono wants its controls made and used in turn.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -7,8 +8,9 @@ Imports System.Reflection
 Friend Module Harness
 
     Sub New()
-        Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Path.GetTempPath(), "zendarel-tests-" & Process.GetCurrentProcess().Id))
-        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Path.GetTempPath(), "zendarel-tests-" & Process.GetCurrentProcess().Id))
+        Dim folder = Path.Combine(Path.GetTempPath(), "zendarel-tests")
+        If Directory.Exists(folder) Then Directory.Delete(folder, True)
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", folder)
     End Sub
 
     ''' <summary>A new Form1, shown, so that its Load has run.</summary>
@@ -27,6 +29,11 @@ Friend Module Harness
 
     ''' <summary>Calls a protected or private member, as the framework does when it raises an event.</summary>
     Function CallHidden(target As Object, name As String, ParamArray args As Object()) As Object
-        Return target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, args)
+        Try
+            Return target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, args)
+        Catch ex As TargetInvocationException
+            ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+            Return Nothing
+        End Try
     End Function
 End Module
