@@ -24,6 +24,18 @@ Public Class ModeTests
         Return {form.BunifuGaugeV1.Value, form.BunifuGaugeP1.Value, form.BunifuGauge_bypass1.Value, form.BunifuGaugeV2.Value, form.BunifuGaugeP2.Value, form.BunifuGauge_bypass2.Value, form.BunifuGaugeV3.Value}
     End Function
 
+    ''' <summary>With both modes running, the STOP button shows MANUAL and stops both timers.</summary>
+    Private Sub StopEndsBothModes(stopButton As Button)
+        form.TextBox_semi_delay.Text = "1000"
+        form.TextBox_auto_delay.Text = "1000"
+        form.Button_start_semi_auto.PerformClick()
+        form.Button_start_auto.PerformClick()
+        stopButton.PerformClick()
+        Assert.Equal("MANUAL", form.Label_MODE.Text)
+        Assert.False(form.Timer_semi_auto.Enabled)
+        Assert.False(form.Timer_auto.Enabled)
+    End Sub
+
     <Fact>
     Public Sub SemiAutoAppliesEachFlowsRowOnStartAndOnEachTick()
         form.Text_control_v1_03.Text = "11" : form.Text_control_P1_03.Text = "22" : form.Text_control_B1_03.Text = "30"
@@ -50,12 +62,7 @@ Public Class ModeTests
         Assert.Equal({66, 77, 40, 33, 44, 18, 55}, Gauges())
         Assert.Equal(700, form.Timer_semi_auto.Interval)
 
-        form.TextBox_auto_delay.Text = "1000"
-        form.Button_start_auto.PerformClick()
-        form.Button_stop_semi_auto.PerformClick()
-        Assert.Equal("MANUAL", form.Label_MODE.Text)
-        Assert.False(form.Timer_semi_auto.Enabled)
-        Assert.False(form.Timer_auto.Enabled)
+        StopEndsBothModes(form.Button_stop_semi_auto)
     End Sub
 
     <Fact>
@@ -88,11 +95,6 @@ Public Class ModeTests
         CallHidden(form.Timer_auto, "OnTick", EventArgs.Empty)
         Assert.Equal(800, form.Timer_auto.Interval)
 
-        form.TextBox_semi_delay.Text = "1000"
-        form.Button_start_semi_auto.PerformClick()
-        form.Button_stop_auto.PerformClick()
-        Assert.Equal("MANUAL", form.Label_MODE.Text)
-        Assert.False(form.Timer_auto.Enabled)
-        Assert.False(form.Timer_semi_auto.Enabled)
+        StopEndsBothModes(form.Button_stop_auto)
     End Sub
 End Class
