@@ -10,7 +10,7 @@ Namespace Bunifu.Framework.UI
     Public Class BunifuDragControl
         Inherits Component
 
-        Private WithEvents _target As Control
+        Public WithEvents TargetControl As Control
         Private _dragging As Boolean
         Private _startMouse As Point
         Private _startLocation As Point
@@ -19,32 +19,24 @@ Namespace Bunifu.Framework.UI
             container.Add(Me)
         End Sub
 
-        Public Property TargetControl As Control
-            Get
-                Return _target
-            End Get
-            Set(v As Control)
-                _target = v
-            End Set
-        End Property
-
         Public Property Horizontal As Boolean = True
         Public Property Vertical As Boolean = True
         Public Property Fixed As Boolean = True
 
         Private Function Moved() As Control
-            If Fixed AndAlso _target.FindForm() IsNot Nothing Then Return _target.FindForm()
-            Return _target
+            Dim form As Form = TargetControl.FindForm()
+            If Fixed AndAlso form IsNot Nothing Then Return form
+            Return TargetControl
         End Function
 
-        Private Sub Target_MouseDown(sender As Object, e As MouseEventArgs) Handles _target.MouseDown
+        Private Sub Target_MouseDown(sender As Object, e As MouseEventArgs) Handles TargetControl.MouseDown
             If e.Button <> MouseButtons.Left Then Return
             _dragging = True
             _startMouse = Control.MousePosition
             _startLocation = Moved().Location
         End Sub
 
-        Private Sub Target_MouseMove(sender As Object, e As MouseEventArgs) Handles _target.MouseMove
+        Private Sub Target_MouseMove(sender As Object, e As MouseEventArgs) Handles TargetControl.MouseMove
             If Not _dragging Then Return
             Dim mouse As Point = Control.MousePosition
             Dim location As Point = _startLocation
@@ -53,7 +45,7 @@ Namespace Bunifu.Framework.UI
             Moved().Location = location
         End Sub
 
-        Private Sub Target_MouseUp(sender As Object, e As MouseEventArgs) Handles _target.MouseUp
+        Private Sub Target_MouseUp(sender As Object, e As MouseEventArgs) Handles TargetControl.MouseUp
             _dragging = False
         End Sub
     End Class
