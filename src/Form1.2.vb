@@ -21,30 +21,35 @@ Partial Public Class Form1
         ' Keeps Value at 0 or above, because setting a TrackBar below its Minimum throws.
         If (TrackBarV1.Value > 0) Then
             TrackBarV1.Value = TrackBarV1.Value - 1
+            TrackBar4_Scroll(TrackBarV1, EventArgs.Empty)
         End If
     End Sub
 
     Private Sub Button_valve2_dec_Click(sender As Object, e As EventArgs) Handles Button_valve2_dec.Click
         If (TrackBarV2.Value > 0) Then
             TrackBarV2.Value = TrackBarV2.Value - 1
+            TrackBarV2_Scroll(TrackBarV2, EventArgs.Empty)
         End If
     End Sub
 
     Private Sub Button_valve3_dec_Click(sender As Object, e As EventArgs) Handles Button_valve3_dec.Click
         If (TrackBarV3.Value > 0) Then
             TrackBarV3.Value = TrackBarV3.Value - 1
+            TrackBarV3_Scroll(TrackBarV3, EventArgs.Empty)
         End If
     End Sub
 
     Private Sub Button_pump1_dec_Click(sender As Object, e As EventArgs) Handles Button_pump1_dec.Click
         If (TrackBarP1.Value > 0) Then
             TrackBarP1.Value = TrackBarP1.Value - 1
+            TrackBarP1_Scroll(TrackBarP1, EventArgs.Empty)
         End If
     End Sub
 
     Private Sub Button_pump2_dec_Click(sender As Object, e As EventArgs) Handles Button_pump2_dec.Click
         If (TrackBarP2.Value > 0) Then
             TrackBarP2.Value = TrackBarP2.Value - 1
+            TrackBarP2_Scroll(TrackBarP2, EventArgs.Empty)
         End If
     End Sub
 
@@ -76,6 +81,7 @@ Partial Public Class Form1
         ' most 100.
         If (TrackBar_bypass1.Value < 50) Then
             TrackBar_bypass1.Value = TrackBar_bypass1.Value + 1
+            BunifuGauge_bypass1.Value = TrackBar_bypass1.Value * 2
             If SerialPort1.IsOpen = True Then
                 ' The value field is always two digits, so values below 10 get a leading zero: 7
                 ' is sent as "&V407" and 23 as "&V423", each followed by CR LF.
@@ -91,6 +97,7 @@ Partial Public Class Form1
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         If (TrackBar_bypass1.Value > 0) Then
             TrackBar_bypass1.Value = TrackBar_bypass1.Value - 1
+            BunifuGauge_bypass1.Value = TrackBar_bypass1.Value * 2
 
             If SerialPort1.IsOpen = True Then
                 If (TrackBar_bypass1.Value < 10) Then
@@ -106,6 +113,7 @@ Partial Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If (TrackBar_bypass2.Value > 0) Then
             TrackBar_bypass2.Value = TrackBar_bypass2.Value - 1
+            BunifuGauge_bypass2.Value = TrackBar_bypass2.Value * 2
             If SerialPort1.IsOpen = True Then
                 If (TrackBar_bypass2.Value < 10) Then
                     SerialPort1.Write("&V50" & TrackBar_bypass2.Value & vbCrLf)
@@ -121,6 +129,7 @@ Partial Public Class Form1
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         If (TrackBar_bypass2.Value < 50) Then
             TrackBar_bypass2.Value = TrackBar_bypass2.Value + 1
+            BunifuGauge_bypass2.Value = TrackBar_bypass2.Value * 2
             If SerialPort1.IsOpen = True Then
                 If (TrackBar_bypass2.Value < 10) Then
                     SerialPort1.Write("&V50" & TrackBar_bypass2.Value & vbCrLf)
@@ -173,11 +182,16 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button_start_record_Click(sender As Object, e As EventArgs) Handles Button_start_record.Click
+        ' Text_time_rec must hold a whole number of at least 1; other text is refused before REC is
+        ' shown, and a running recording keeps its interval.
+        Dim delay As Integer
+        If Not Int32.TryParse(Text_time_rec.Text, delay) OrElse delay < 1 Then
+            MsgBox("Record Time must be a whole number of seconds, 1 or more.")
+            Return
+        End If
         Label_REC.Visible = True
 
-
-        ' Text_time_rec must hold a whole number; Parse throws on empty or non-numeric text.
-        rec_delay = Int32.Parse(Text_time_rec.Text)
+        rec_delay = delay
 
         ' recording is the flag: the clock tick logs only while it is set, and Stop clears it.
         ' Label_REC.Visible cannot serve, since it reads False while the Control screen is hidden.
@@ -197,7 +211,7 @@ Partial Public Class Form1
             sw.WriteLine(textw)
             ' Column header written once per START REC block; the data lines appended later are
             ' separated by " / ".
-            sw.WriteLine(" DD MM YYY /HH MM SS /FLOW1/FLOW2/FLOW3/FLOW4/VALVE1/VALVE2/VALVE3/VALVE4/PUMP1/PUMP2/Bypass1/Bypass2")
+            sw.WriteLine(" DD MM YYY /HH MM SS /FLOW1/FLOW2/FLOW3/FLOW4/VALVE1/VALVE2/VALVE3/PUMP1/PUMP2/Bypass1/Bypass2")
             sw.Close()
         End If
     End Sub
@@ -247,9 +261,9 @@ Partial Public Class Form1
                     ' writes.
                     Label_REC.ForeColor = Color.Green
                 End If
-                ' With rec_delay = 5 a line is written at count 5, the count reaches 6 on the next
-                ' second and is reset to 0, so lines come every 6 seconds.
-                If rec_delay_count > rec_delay Then
+                ' With rec_delay = 5 a line is written at count 5 and the count is reset to 0, so
+                ' lines come every 5 seconds.
+                If rec_delay_count >= rec_delay Then
                     rec_delay_count = 0
                 End If
 

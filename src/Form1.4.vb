@@ -18,11 +18,9 @@ Partial Public Class Form1
         ' the label showing SEMI AUTO with the timer unchanged.
         Timer_semi_auto.Interval = semi_auto_delay
 
-        Timer_semi_auto.Enabled = True
-
-        ' These parses run after the timer is already enabled. If one throws (empty or non-numeric
-        ' text, or a number outside the Int32 range), the timer keeps running with the new
-        ' interval and no setpoints are applied.
+        ' The timer is enabled only after every setpoint below is applied. If a parse throws (empty
+        ' or non-numeric text, or a number outside the Int32 range), no setpoints are applied and
+        ' this click starts no run.
         semi_auto_flow1 = Int32.Parse(TextBox_semi_flow1.Text)
         semi_auto_flow2 = Int32.Parse(TextBox_semi_flow2.Text)
         semi_auto_flow3 = Int32.Parse(TextBox_semi_flow3.Text)
@@ -579,6 +577,8 @@ Partial Public Class Form1
                 SerialPort1.Write("&V5" & TrackBar_bypass2.Value & vbCrLf)
             End If
         End If
+
+        Timer_semi_auto.Enabled = True
     End Sub
 
     ''' <summary>
@@ -627,11 +627,12 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Each tick reads the delay box again, so an edited delay takes effect from the next interval.
-    ''' Text that no longer parses makes every tick throw.
+    ''' While the box holds no whole number of at least 1, as while it is retyped, the timer keeps
+    ''' its interval.
     ''' </summary>
     Private Sub Timer_auto_Tick(sender As Object, e As EventArgs) Handles Timer_auto.Tick
 
-        auto_delay = Int32.Parse(TextBox_auto_delay.Text)
+        If Not Int32.TryParse(TextBox_auto_delay.Text, auto_delay) OrElse auto_delay < 1 Then Return
 
         Timer_auto.Interval = auto_delay
 

@@ -13,19 +13,19 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Timer_semi_auto_Tick(sender As Object, e As EventArgs) Handles Timer_semi_auto.Tick
         ' The delay is reread on every tick, so editing the box changes the pace from the next
-        ' step on without restarting the run. Integer.Parse throws on empty or non-numeric text.
-        ' Interval must be at least 1, so a zero or negative delay also throws. Either way the
-        ' tick ends before any row is loaded or sent.
-        semi_auto_delay = Integer.Parse(TextBox_semi_delay.Text)
+        ' step on without restarting the run. While the delay box holds no whole number of at least
+        ' 1, or a flow box no whole number, as while one is retyped, the tick ends before any row is
+        ' loaded or sent.
+        If Not Integer.TryParse(TextBox_semi_delay.Text, semi_auto_delay) OrElse semi_auto_delay < 1 Then Return
         ' Assigning Interval on a running Windows Forms timer restarts its count, so the next tick
         ' comes one full delay after this point.
         Timer_semi_auto.Interval = semi_auto_delay
         ' Each flow box picks one row of the step table, 0 to 30, and the three groups may sit on
         ' different rows. A number outside that range matches no block below, so that group keeps
         ' the table values from an earlier tick.
-        semi_auto_flow1 = Integer.Parse(TextBox_semi_flow1.Text)
-        semi_auto_flow2 = Integer.Parse(TextBox_semi_flow2.Text)
-        semi_auto_flow3 = Integer.Parse(TextBox_semi_flow3.Text)
+        If Not Integer.TryParse(TextBox_semi_flow1.Text, semi_auto_flow1) Then Return
+        If Not Integer.TryParse(TextBox_semi_flow2.Text, semi_auto_flow2) Then Return
+        If Not Integer.TryParse(TextBox_semi_flow3.Text, semi_auto_flow3) Then Return
 
 
         ' Row 0 of group 1 feeds valve 1, pump 1 and bypass 1. Every later block repeats this for
@@ -724,6 +724,7 @@ Partial Public Class Form1
         ' other increment buttons use the same cap.
         If TrackBarP2.Value < 99 Then
             TrackBarP2.Value = TrackBarP2.Value + 1
+            TrackBarP2_Scroll(TrackBarP2, EventArgs.Empty)
         End If
 
     End Sub
@@ -731,24 +732,28 @@ Partial Public Class Form1
     Private Sub Button_pump1_inc_Click(sender As Object, e As EventArgs) Handles Button_pump1_inc.Click
         If TrackBarP1.Value < 99 Then
             TrackBarP1.Value = TrackBarP1.Value + 1
+            TrackBarP1_Scroll(TrackBarP1, EventArgs.Empty)
         End If
     End Sub
 
     Private Sub Button_valve3_inc_Click(sender As Object, e As EventArgs) Handles Button_valve3_inc.Click
         If TrackBarV3.Value < 99 Then
             TrackBarV3.Value = TrackBarV3.Value + 1
+            TrackBarV3_Scroll(TrackBarV3, EventArgs.Empty)
         End If
     End Sub
 
     Private Sub Button_valve2_inc_Click(sender As Object, e As EventArgs) Handles Button_valve2_inc.Click
         If TrackBarV2.Value < 99 Then
             TrackBarV2.Value = TrackBarV2.Value + 1
+            TrackBarV2_Scroll(TrackBarV2, EventArgs.Empty)
         End If
     End Sub
 
     Private Sub Button_valve1_inc_Click(sender As Object, e As EventArgs) Handles Button_valve1_inc.Click
         If TrackBarV1.Value < 99 Then
             TrackBarV1.Value = TrackBarV1.Value + 1
+            TrackBar4_Scroll(TrackBarV1, EventArgs.Empty)
         End If
     End Sub
 
@@ -783,9 +788,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Scroll fires only when the user moves the slider by mouse or keyboard. The gauge follows the
-    ''' slider even while the port is closed, so gauge and hardware can disagree until the next
-    ''' send.
+    ''' Scroll fires only when the user moves the slider by mouse or keyboard, so the ++ and --
+    ''' buttons call these handlers after they move it. The gauge follows the slider even while the
+    ''' port is closed, so gauge and hardware can disagree until the next send.
     ''' </summary>
     Private Sub TrackBarP2_Scroll(sender As Object, e As EventArgs) Handles TrackBarP2.Scroll
         BunifuGaugeP2.Value = TrackBarP2.Value

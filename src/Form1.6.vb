@@ -17,8 +17,8 @@ Partial Public Class Form1
         For i = 0 To Count
             cmbPort.Items.Add(myPort(i))
         Next
-        ' Preselects the first port in the list. This needs at least one port to be listed.
-        cmbPort.Text = cmbPort.Items(0)
+        ' Preselects the first port in the list, when one is listed.
+        If cmbPort.Items.Count > 0 Then cmbPort.Text = cmbPort.Items(0)
         SerialPort1.BaudRate = "9600"
 
         ' Each box shows the saved setting with the same number suffix. Valves, pumps and bypasses
@@ -270,24 +270,28 @@ Partial Public Class Form1
     ''' controller has to use the same settings.
     ''' </summary>
     Private Sub btnConnect_Click(sender As Object, e As EventArgs) Handles btnConnect.Click
-        SerialPort1.PortName = cmbPort.Text
-        SerialPort1.BaudRate = "9600"
-        SerialPort1.Parity = IO.Ports.Parity.None
-        SerialPort1.StopBits = IO.Ports.StopBits.One
-        SerialPort1.DataBits = 8
-        SerialPort1.ReadTimeout = 1000
-        ' If the port is already open, clicking sends the character "0" instead of opening it
-        ' again.
-        If SerialPort1.IsOpen Then
-            SerialPort1.Write("0")
-        Else
-            ' Open throws if the port is missing or already in use. The buttons only change after
-            ' a successful open.
-            SerialPort1.Open()
-            btnConnect.Enabled = False
-            btnDisconnect.Enabled = True
-            Thread.Sleep(100)
-        End If
+        Try
+            SerialPort1.PortName = cmbPort.Text
+            SerialPort1.BaudRate = "9600"
+            SerialPort1.Parity = IO.Ports.Parity.None
+            SerialPort1.StopBits = IO.Ports.StopBits.One
+            SerialPort1.DataBits = 8
+            SerialPort1.ReadTimeout = 1000
+            ' If the port is already open, clicking sends the character "0" instead of opening it
+            ' again.
+            If SerialPort1.IsOpen Then
+                SerialPort1.Write("0")
+            Else
+                ' Open throws if the port is missing or already in use, and PortName if none is
+                ' named. The buttons only change after a successful open.
+                SerialPort1.Open()
+                btnConnect.Enabled = False
+                btnDisconnect.Enabled = True
+                Thread.Sleep(100)
+            End If
+        Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException OrElse TypeOf ex Is ArgumentException
+            MsgBox(ex.Message)
+        End Try
     End Sub
     ''' <summary>
     ''' Lists the ports again, as Form1_Load does. The typed port name is left as it is.

@@ -21,6 +21,22 @@ Friend Module Harness
         Return form
     End Function
 
+    ''' <summary>Runs the click and closes the message box it shows; tells whether one was shown.</summary>
+    Function ClosesAMessageBox(click As Action) As Boolean
+        Dim shown = False
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
+                                            shown = True
+                                            box.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            click()
+        End Using
+        Return shown
+    End Function
+
     ReadOnly Property Settings As ZENDAREL.My.MySettings
         Get
             Return ZENDAREL.My.MySettings.Default

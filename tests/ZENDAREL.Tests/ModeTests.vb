@@ -66,7 +66,7 @@ Public Class ModeTests
     End Sub
 
     <Fact>
-    Public Sub ASemiAutoDelayThatIsNoNumberThrowsAndMovesNoSlider()
+    Public Sub ABoxThatIsNoNumberStopsSemiAutoStartAndSkipsItsTick()
         form.Text_control_v1_00.Text = "12"
         form.Button_setting.PerformClick()
         form.TextBox_semi_flow1.Text = "0"
@@ -74,9 +74,20 @@ Public Class ModeTests
         Assert.Throws(Of FormatException)(Sub() form.Button_start_semi_auto.PerformClick())
         Assert.Equal(0, form.TrackBarV1.Value)
 
-        form.TextBox_semi_delay.Text = "soon"
-        Assert.Throws(Of FormatException)(Sub() CallHidden(form.Timer_semi_auto, "OnTick", EventArgs.Empty))
+        form.TextBox_semi_delay.Text = "1000"
+        form.TextBox_semi_flow1.Text = ""
+        Assert.Throws(Of FormatException)(Sub() form.Button_start_semi_auto.PerformClick())
+        Assert.False(form.Timer_semi_auto.Enabled)
+
+        ' A box being retyped while the mode runs: the tick loads and sends nothing, and keeps its delay.
+        CallHidden(form.Timer_semi_auto, "OnTick", EventArgs.Empty)
+        form.TextBox_semi_flow1.Text = "0"
+        For Each delay In {"soon", "0"}
+            form.TextBox_semi_delay.Text = delay
+            CallHidden(form.Timer_semi_auto, "OnTick", EventArgs.Empty)
+        Next
         Assert.Equal(0, form.TrackBarV1.Value)
+        Assert.Equal(1000, form.Timer_semi_auto.Interval)
     End Sub
 
     <Fact>
@@ -93,6 +104,12 @@ Public Class ModeTests
 
         form.TextBox_auto_delay.Text = "800"
         CallHidden(form.Timer_auto, "OnTick", EventArgs.Empty)
+        Assert.Equal(800, form.Timer_auto.Interval)
+        ' A delay being retyped keeps the last one.
+        For Each delay In {"", "0"}
+            form.TextBox_auto_delay.Text = delay
+            CallHidden(form.Timer_auto, "OnTick", EventArgs.Empty)
+        Next
         Assert.Equal(800, form.Timer_auto.Interval)
 
         StopEndsBothModes(form.Button_stop_auto)

@@ -4,9 +4,8 @@ Public Class ProgramTests
     Private Shared Function Xdotool(args As String) As String
         Dim info As New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Using tool = Process.Start(info)
-            Dim output = tool.StandardOutput.ReadToEnd()
-            tool.WaitForExit()
-            Return output.Trim()
+            If Not tool.WaitForExit(20000) Then tool.Kill()
+            Return tool.StandardOutput.ReadToEnd().Trim()
         End Using
     End Function
 
@@ -15,9 +14,15 @@ Public Class ProgramTests
             .Select(Function(line) line.Split("="c)).ToDictionary(Function(pair) pair(0), Function(pair) CInt(pair(1)))
     End Function
 
+    ''' <summary>
+    ''' Runs the program as on a machine that lists no serial ports: in a mount namespace of its own,
+    ''' /dev holds only what Mono needs.
+    ''' </summary>
+    Private Const NoPorts As String = "-m sh -c 'mount --bind /dev /mnt && mount -t tmpfs none /dev && for node in null zero random urandom; do touch /dev/$node && mount --bind /mnt/$node /dev/$node; done && exec mono ZENDAREL.exe'"
+
     <Fact>
-    Public Sub TheTopBarDragsTheWindowAndTheCornerPictureEndsTheProgram()
-        Dim start As New ProcessStartInfo("mono", "ZENDAREL.exe") With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
+    Public Sub WithNoPortsTheProgramStartsTheTopBarDragsTheWindowAndTheCornerPictureEndsIt()
+        Dim start As New ProcessStartInfo("unshare", NoPorts) With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
         Using program = Process.Start(start)
             Try
                 Dim window = Xdotool("search --sync --onlyvisible --name ""FLOW CONTROL""").Split({vbLf}, StringSplitOptions.None)(0)

@@ -35,7 +35,7 @@ Public Class RecordTests
             form.Text_time_rec.Text = "2"
             form.Button_start_record.PerformClick()
             Assert.StartsWith("----------- START REC", File.ReadAllLines(log)(0))
-            Assert.Equal({"Record = 2 mS /", " DD MM YYY /HH MM SS /FLOW1/FLOW2/FLOW3/FLOW4/VALVE1/VALVE2/VALVE3/VALVE4/PUMP1/PUMP2/Bypass1/Bypass2"}, File.ReadAllLines(log).Skip(1))
+            Assert.Equal({"Record = 2 mS /", " DD MM YYY /HH MM SS /FLOW1/FLOW2/FLOW3/FLOW4/VALVE1/VALVE2/VALVE3/PUMP1/PUMP2/Bypass1/Bypass2"}, File.ReadAllLines(log).Skip(1))
 
             form.TrackBarV2.Value = 7
             CallHidden(form.TrackBarV2, "OnScroll", EventArgs.Empty)
@@ -44,6 +44,13 @@ Public Class RecordTests
             TickInTheNextSecond(form)
             Assert.Equal(4, File.ReadAllLines(log).Length)
             Assert.EndsWith("  /  /  /  /  / 0 / 7 / 0 / 0 / 0 / 0 / 0", File.ReadAllLines(log).Last())
+
+            ' An interval the timer cannot take is refused; the recording goes on at its own.
+            form.Text_time_rec.Text = "0"
+            Assert.True(ClosesAMessageBox(AddressOf form.Button_start_record.PerformClick))
+            TickInTheNextSecond(form)
+            TickInTheNextSecond(form)
+            Assert.Equal(5, File.ReadAllLines(log).Length)
             form.Button_control.PerformClick()
             Assert.True(form.Label_REC.Visible)
 
@@ -54,7 +61,7 @@ Public Class RecordTests
             For tick = 1 To 3
                 TickInTheNextSecond(form)
             Next
-            Assert.Equal(4, File.ReadAllLines(log).Length)
+            Assert.Equal(5, File.ReadAllLines(log).Length)
         End Using
         File.Delete(log)
     End Sub

@@ -62,12 +62,24 @@ Public Class SerialTests
         Assert.False(form.SerialPort1.IsOpen)
         Assert.True(form.btnConnect.Enabled)
         Assert.False(form.btnDisconnect.Enabled)
+
+        form.cmbPort.Text = Path.Combine(folder, "missing")
+        Assert.True(ClosesAMessageBox(AddressOf form.btnConnect.PerformClick))
+        Assert.False(form.SerialPort1.IsOpen)
+        Assert.True(form.btnConnect.Enabled)
+        Assert.False(form.btnDisconnect.Enabled)
     End Sub
 
     <Fact>
     Public Sub SlidersButtonsAndCalibrateSendTheirCommands()
         form.TrackBarV1.Value = 5
         CallHidden(form.TrackBarV1, "OnScroll", EventArgs.Empty)
+        Assert.Equal("&V105", controller.ReadLine())
+        Assert.Equal(5, form.BunifuGaugeV1.Value)
+        form.Button_valve1_inc.PerformClick()
+        Assert.Equal("&V106", controller.ReadLine())
+        Assert.Equal(6, form.BunifuGaugeV1.Value)
+        form.Button_valve1_dec.PerformClick()
         Assert.Equal("&V105", controller.ReadLine())
         Assert.Equal(5, form.BunifuGaugeV1.Value)
 
@@ -77,6 +89,7 @@ Public Class SerialTests
         form.Button4.PerformClick()
         Assert.Equal("&V401", controller.ReadLine())
         Assert.Equal(1, form.TrackBar_bypass1.Value)
+        Assert.Equal(2, form.BunifuGauge_bypass1.Value)
 
         form.Button6.PerformClick()
         Assert.Equal("&V4H", controller.ReadLine())
