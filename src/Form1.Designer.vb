@@ -1089,11 +1089,11 @@ Partial Class Form1
         '
         Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel4.Controls.Add(Me.Button6)
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
+        InitializePanelsAndValve3Steps()
+        InitializeFlow2Steps()
+        InitializeFlow2And1Steps()
+        InitializeFlow1StepsAndSetting()
+        InitializeSettingAndSideBar()
 
     End Sub
 End Class

@@ -2,7 +2,7 @@ Partial Class Form1
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeFlow2Steps()
         Me.GroupBox2.Controls.Add(Me.Label69)
         Me.GroupBox2.Controls.Add(Me.Text_control_v2_20)
         Me.GroupBox2.Controls.Add(Me.Text_control_B2_19)
