@@ -21,7 +21,7 @@ Partial Public Class Form1
         ' Keeps Value at 0 or above, because setting a TrackBar below its Minimum throws.
         If (TrackBarV1.Value > 0) Then
             TrackBarV1.Value = TrackBarV1.Value - 1
-            TrackBar4_Scroll(TrackBarV1, EventArgs.Empty)
+            TrackBarV1_Scroll(TrackBarV1, EventArgs.Empty)
         End If
     End Sub
 
@@ -53,7 +53,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+    Private Sub Button_bypass1_calibrate_Click(sender As Object, e As EventArgs) Handles Button_bypass1_calibrate.Click
         ' Reset zeroes the gauge and slider and sends the "H" form of the command instead of a
         ' numeric value.
         BunifuGauge_bypass1.Value = 0
@@ -68,7 +68,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+    Private Sub Button_bypass2_calibrate_Click(sender As Object, e As EventArgs) Handles Button_bypass2_calibrate.Click
         BunifuGauge_bypass2.Value = 0
         TrackBar_bypass2.Value = 0
         If SerialPort1.IsOpen = True Then
@@ -76,7 +76,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub Button_bypass1_inc_Click(sender As Object, e As EventArgs) Handles Button_bypass1_inc.Click
         ' The upper limit of 50 matches the Scroll handler's doubling, so the gauge reaches at
         ' most 100.
         If (TrackBar_bypass1.Value < 50) Then
@@ -94,7 +94,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub Button_bypass1_dec_Click(sender As Object, e As EventArgs) Handles Button_bypass1_dec.Click
         If (TrackBar_bypass1.Value > 0) Then
             TrackBar_bypass1.Value = TrackBar_bypass1.Value - 1
             BunifuGauge_bypass1.Value = TrackBar_bypass1.Value * 2
@@ -110,7 +110,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button_bypass2_dec_Click(sender As Object, e As EventArgs) Handles Button_bypass2_dec.Click
         If (TrackBar_bypass2.Value > 0) Then
             TrackBar_bypass2.Value = TrackBar_bypass2.Value - 1
             BunifuGauge_bypass2.Value = TrackBar_bypass2.Value * 2
@@ -126,7 +126,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button_bypass2_inc_Click(sender As Object, e As EventArgs) Handles Button_bypass2_inc.Click
         If (TrackBar_bypass2.Value < 50) Then
             TrackBar_bypass2.Value = TrackBar_bypass2.Value + 1
             BunifuGauge_bypass2.Value = TrackBar_bypass2.Value * 2
@@ -307,7 +307,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button_setting_Click(sender As Object, e As EventArgs) Handles Button_setting.Click
 
-        Label52.Text = "Setting"
+        Label_header.Text = "Setting"
         Panel_top.BackColor = Color.Red
 
         Panel_setting.Visible = True
@@ -318,7 +318,7 @@ Partial Public Class Form1
 
     Private Sub Button_profile_Click(sender As Object, e As EventArgs) Handles Button_profile.Click
 
-        Label52.Text = "Profile"
+        Label_header.Text = "Profile"
         Panel_top.BackColor = Color.Orange
 
         Panel_profile.Visible = True
@@ -329,7 +329,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button_control_Click_1(sender As Object, e As EventArgs) Handles Button_control.Click
-        Label52.Text = "Control"
+        Label_header.Text = "Control"
         Panel_top.BackColor = Color.BlueViolet
 
         Panel_display.Visible = True
@@ -339,8 +339,8 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button_connect.Click
-        Label52.Text = "Connect/Record"
+    Private Sub Button_connect_Click(sender As Object, e As EventArgs) Handles Button_connect.Click
+        Label_header.Text = "Connect/Record"
         Panel_top.BackColor = Color.DodgerBlue
 
         Panel_connect.Visible = True
@@ -350,7 +350,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button10_Click_1(sender As Object, e As EventArgs) Handles Button10.Click
+    Private Sub Button_save_record_Click(sender As Object, e As EventArgs) Handles Button_save_record.Click
 
         ' Only the record file name and interval are saved here; the other settings are saved
         ' separately.

@@ -52,12 +52,12 @@ Partial Class Form1
     Friend WithEvents Button_pump1_dec As System.Windows.Forms.Button
     Friend WithEvents Button_pump1_inc As System.Windows.Forms.Button
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button_bypass2_dec As System.Windows.Forms.Button
+    Friend WithEvents Button_bypass2_inc As System.Windows.Forms.Button
+    Friend WithEvents Button_bypass1_dec As System.Windows.Forms.Button
+    Friend WithEvents Button_bypass1_inc As System.Windows.Forms.Button
+    Friend WithEvents Button_bypass2_calibrate As System.Windows.Forms.Button
+    Friend WithEvents Button_bypass1_calibrate As System.Windows.Forms.Button
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
 

@@ -757,18 +757,18 @@ Partial Class Form1
         Me.Label23.TabIndex = 64
         Me.Label23.Text = "VALVE1"
         '
-        'Label52
+        'Label_header
         '
-        Me.Label52.AutoSize = True
-        Me.Label52.BackColor = System.Drawing.Color.Transparent
-        Me.Label52.Font = New System.Drawing.Font("Microsoft Sans Serif", 19.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label52.ForeColor = System.Drawing.Color.White
-        Me.Label52.Location = New System.Drawing.Point(364, 7)
-        Me.Label52.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.Label52.Name = "Label52"
-        Me.Label52.Size = New System.Drawing.Size(109, 31)
-        Me.Label52.TabIndex = 77
-        Me.Label52.Text = "Control"
+        Me.Label_header.AutoSize = True
+        Me.Label_header.BackColor = System.Drawing.Color.Transparent
+        Me.Label_header.Font = New System.Drawing.Font("Microsoft Sans Serif", 19.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label_header.ForeColor = System.Drawing.Color.White
+        Me.Label_header.Location = New System.Drawing.Point(364, 7)
+        Me.Label_header.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.Label_header.Name = "Label_header"
+        Me.Label_header.Size = New System.Drawing.Size(109, 31)
+        Me.Label_header.TabIndex = 77
+        Me.Label_header.Text = "Control"
         '
         'PictureBox1
         '
@@ -811,7 +811,7 @@ Partial Class Form1
         '
         Me.Panel_top.BackColor = System.Drawing.Color.FromArgb(CType(CType(130, Byte), Integer), CType(CType(61, Byte), Integer), CType(CType(191, Byte), Integer))
         Me.Panel_top.Controls.Add(Me.PictureBox1)
-        Me.Panel_top.Controls.Add(Me.Label52)
+        Me.Panel_top.Controls.Add(Me.Label_header)
         Me.Panel_top.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel_top.Location = New System.Drawing.Point(0, 0)
         Me.Panel_top.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)

@@ -9,11 +9,11 @@ Partial Class Form1
         ' Panel4
         ' 
         Panel4.Controls.Add(TrackBar_bypass1)
-        Panel4.Controls.Add(Button1)
-        Panel4.Controls.Add(Button2)
-        Panel4.Controls.Add(Button3)
-        Panel4.Controls.Add(Button4)
-        Panel4.Controls.Add(Button5)
+        Panel4.Controls.Add(Button_bypass2_dec)
+        Panel4.Controls.Add(Button_bypass2_inc)
+        Panel4.Controls.Add(Button_bypass1_dec)
+        Panel4.Controls.Add(Button_bypass1_inc)
+        Panel4.Controls.Add(Button_bypass2_calibrate)
         Panel4.Controls.Add(Label14)
         Panel4.Controls.Add(Label15)
         Panel4.Controls.Add(TrackBar_bypass2)
@@ -25,15 +25,15 @@ Partial Class Form1
         Panel4.Size = New Size(206, 450)
         Panel4.TabIndex = 73
         ' 
-        ' Button6
+        ' Button_bypass1_calibrate
         ' 
-        Button6.Location = New Point(15, 141)
-        Button6.Margin = New Padding(2, 3, 2, 3)
-        Button6.Name = "Button6"
-        Button6.Size = New Size(114, 36)
-        Button6.TabIndex = 73
-        Button6.Text = "Calibrate(off)"
-        Button6.UseVisualStyleBackColor = True
+        Button_bypass1_calibrate.Location = New Point(15, 141)
+        Button_bypass1_calibrate.Margin = New Padding(2, 3, 2, 3)
+        Button_bypass1_calibrate.Name = "Button_bypass1_calibrate"
+        Button_bypass1_calibrate.Size = New Size(114, 36)
+        Button_bypass1_calibrate.TabIndex = 73
+        Button_bypass1_calibrate.Text = "Calibrate(off)"
+        Button_bypass1_calibrate.UseVisualStyleBackColor = True
         ' 
         ' TrackBar_bypass1
         ' 
@@ -44,55 +44,55 @@ Partial Class Form1
         TrackBar_bypass1.Size = New Size(114, 45)
         TrackBar_bypass1.TabIndex = 80
         ' 
-        ' Button1
+        ' Button_bypass2_dec
         ' 
-        Button1.Location = New Point(152, 300)
-        Button1.Margin = New Padding(2, 2, 2, 2)
-        Button1.Name = "Button1"
-        Button1.Size = New Size(46, 33)
-        Button1.TabIndex = 79
-        Button1.Text = "--"
-        Button1.UseVisualStyleBackColor = True
+        Button_bypass2_dec.Location = New Point(152, 300)
+        Button_bypass2_dec.Margin = New Padding(2, 2, 2, 2)
+        Button_bypass2_dec.Name = "Button_bypass2_dec"
+        Button_bypass2_dec.Size = New Size(46, 33)
+        Button_bypass2_dec.TabIndex = 79
+        Button_bypass2_dec.Text = "--"
+        Button_bypass2_dec.UseVisualStyleBackColor = True
         ' 
-        ' Button2
+        ' Button_bypass2_inc
         ' 
-        Button2.Location = New Point(152, 263)
-        Button2.Margin = New Padding(2, 2, 2, 2)
-        Button2.Name = "Button2"
-        Button2.Size = New Size(46, 33)
-        Button2.TabIndex = 78
-        Button2.Text = "++"
-        Button2.UseVisualStyleBackColor = True
+        Button_bypass2_inc.Location = New Point(152, 263)
+        Button_bypass2_inc.Margin = New Padding(2, 2, 2, 2)
+        Button_bypass2_inc.Name = "Button_bypass2_inc"
+        Button_bypass2_inc.Size = New Size(46, 33)
+        Button_bypass2_inc.TabIndex = 78
+        Button_bypass2_inc.Text = "++"
+        Button_bypass2_inc.UseVisualStyleBackColor = True
         ' 
-        ' Button3
+        ' Button_bypass1_dec
         ' 
-        Button3.Location = New Point(152, 93)
-        Button3.Margin = New Padding(2, 2, 2, 2)
-        Button3.Name = "Button3"
-        Button3.Size = New Size(46, 33)
-        Button3.TabIndex = 77
-        Button3.Text = "--"
-        Button3.UseVisualStyleBackColor = True
+        Button_bypass1_dec.Location = New Point(152, 93)
+        Button_bypass1_dec.Margin = New Padding(2, 2, 2, 2)
+        Button_bypass1_dec.Name = "Button_bypass1_dec"
+        Button_bypass1_dec.Size = New Size(46, 33)
+        Button_bypass1_dec.TabIndex = 77
+        Button_bypass1_dec.Text = "--"
+        Button_bypass1_dec.UseVisualStyleBackColor = True
         ' 
-        ' Button4
+        ' Button_bypass1_inc
         ' 
-        Button4.Location = New Point(152, 57)
-        Button4.Margin = New Padding(2, 2, 2, 2)
-        Button4.Name = "Button4"
-        Button4.Size = New Size(46, 33)
-        Button4.TabIndex = 76
-        Button4.Text = "++"
-        Button4.UseVisualStyleBackColor = True
+        Button_bypass1_inc.Location = New Point(152, 57)
+        Button_bypass1_inc.Margin = New Padding(2, 2, 2, 2)
+        Button_bypass1_inc.Name = "Button_bypass1_inc"
+        Button_bypass1_inc.Size = New Size(46, 33)
+        Button_bypass1_inc.TabIndex = 76
+        Button_bypass1_inc.Text = "++"
+        Button_bypass1_inc.UseVisualStyleBackColor = True
         ' 
-        ' Button5
+        ' Button_bypass2_calibrate
         ' 
-        Button5.Location = New Point(15, 348)
-        Button5.Margin = New Padding(2, 3, 2, 3)
-        Button5.Name = "Button5"
-        Button5.Size = New Size(114, 36)
-        Button5.TabIndex = 75
-        Button5.Text = "Calibrate(off)"
-        Button5.UseVisualStyleBackColor = True
+        Button_bypass2_calibrate.Location = New Point(15, 348)
+        Button_bypass2_calibrate.Margin = New Padding(2, 3, 2, 3)
+        Button_bypass2_calibrate.Name = "Button_bypass2_calibrate"
+        Button_bypass2_calibrate.Size = New Size(114, 36)
+        Button_bypass2_calibrate.TabIndex = 75
+        Button_bypass2_calibrate.Text = "Calibrate(off)"
+        Button_bypass2_calibrate.UseVisualStyleBackColor = True
         ' 
         ' Label14
         ' 
@@ -171,7 +171,7 @@ Partial Class Form1
         ' 
         ' Panel_connect
         ' 
-        Panel_connect.Controls.Add(Button10)
+        Panel_connect.Controls.Add(Button_save_record)
         Panel_connect.Controls.Add(Label_time)
         Panel_connect.Controls.Add(Label20)
         Panel_connect.Controls.Add(Button_stop_record)
@@ -193,15 +193,15 @@ Partial Class Form1
         Panel_connect.TabIndex = 75
         Panel_connect.Visible = False
         ' 
-        ' Button10
+        ' Button_save_record
         ' 
-        Button10.Font = New Font("Microsoft Sans Serif", 10.2F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
-        Button10.Location = New Point(460, 575)
-        Button10.Name = "Button10"
-        Button10.Size = New Size(121, 42)
-        Button10.TabIndex = 75
-        Button10.Text = "SAVE"
-        Button10.UseVisualStyleBackColor = True
+        Button_save_record.Font = New Font("Microsoft Sans Serif", 10.2F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Button_save_record.Location = New Point(460, 575)
+        Button_save_record.Name = "Button_save_record"
+        Button_save_record.Size = New Size(121, 42)
+        Button_save_record.TabIndex = 75
+        Button_save_record.Text = "SAVE"
+        Button_save_record.UseVisualStyleBackColor = True
         ' 
         ' Label_time
         ' 

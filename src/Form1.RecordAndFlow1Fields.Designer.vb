@@ -26,7 +26,7 @@ Partial Class Form1
   Friend WithEvents Label_time As Label
   Friend WithEvents BunifuDragControl1 As Bunifu.Framework.UI.BunifuDragControl
   Friend WithEvents PictureBox1 As PictureBox
-  Friend WithEvents Label52 As Label
+  Friend WithEvents Label_header As Label
   Friend WithEvents GroupBox1 As GroupBox
   Friend WithEvents Text_control_B1_30 As TextBox
   Friend WithEvents Text_control_P1_30 As TextBox

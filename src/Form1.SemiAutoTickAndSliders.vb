@@ -753,7 +753,7 @@ Partial Public Class Form1
     Private Sub Button_valve1_inc_Click(sender As Object, e As EventArgs) Handles Button_valve1_inc.Click
         If TrackBarV1.Value < 99 Then
             TrackBarV1.Value = TrackBarV1.Value + 1
-            TrackBar4_Scroll(TrackBarV1, EventArgs.Empty)
+            TrackBarV1_Scroll(TrackBarV1, EventArgs.Empty)
         End If
     End Sub
 
@@ -843,10 +843,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Handles TrackBarV1. Gauge V1 follows the slider, and the level goes out as channel V1, e.g.
-    ''' 5 as "&amp;V105".
+    ''' Gauge V1 follows the slider, and the level goes out as channel V1, e.g. 5 as "&amp;V105".
     ''' </summary>
-    Private Sub TrackBar4_Scroll(sender As Object, e As EventArgs) Handles TrackBarV1.Scroll
+    Private Sub TrackBarV1_Scroll(sender As Object, e As EventArgs) Handles TrackBarV1.Scroll
         BunifuGaugeV1.Value = TrackBarV1.Value
         If SerialPort1.IsOpen Then
             If (TrackBarV1.Value < 10) Then

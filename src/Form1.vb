@@ -158,7 +158,7 @@ Partial Public Class Form1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button_save_record As System.Windows.Forms.Button
     Friend WithEvents Label_MODE As System.Windows.Forms.Label
     ''' <summary>
     ''' These two timers run the semi-automatic and automatic sequences. Because both tick on the UI

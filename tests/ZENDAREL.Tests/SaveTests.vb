@@ -53,7 +53,7 @@ Public Class SaveTests
             form.Button_connect.PerformClick()
             form.Txt_save_file.Text = "flowlog"
             form.Text_time_rec.Text = "9"
-            form.Button10.PerformClick()
+            form.Button_save_record.PerformClick()
         End Using
 
         Settings.Reload()

@@ -86,12 +86,12 @@ Public Class SerialTests
         form.Buttonoff1.PerformClick()
         Assert.Equal("&P100", controller.ReadLine())
 
-        form.Button4.PerformClick()
+        form.Button_bypass1_inc.PerformClick()
         Assert.Equal("&V401", controller.ReadLine())
         Assert.Equal(1, form.TrackBar_bypass1.Value)
         Assert.Equal(2, form.BunifuGauge_bypass1.Value)
 
-        form.Button6.PerformClick()
+        form.Button_bypass1_calibrate.PerformClick()
         Assert.Equal("&V4H", controller.ReadLine())
         Assert.Equal(0, form.TrackBar_bypass1.Value)
         Assert.Equal(0, form.BunifuGauge_bypass1.Value)

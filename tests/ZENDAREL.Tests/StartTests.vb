@@ -36,7 +36,7 @@ Public Class StartTests
                 For Each panel In panels
                     Assert.Equal(panel Is screen.Item2, panel.Visible)
                 Next
-                Assert.Equal(screen.Item3, form.Label52.Text)
+                Assert.Equal(screen.Item3, form.Label_header.Text)
                 Assert.Equal(screen.Item4, form.Panel_top.BackColor)
             Next
         End Using
