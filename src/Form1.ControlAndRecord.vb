@@ -207,8 +207,7 @@ Partial Public Class Form1
             Dim recfile_path As String = Application.StartupPath() & "\" & Txt_save_file.Text & ".log"
             Dim sw As StreamWriter = File.AppendText(recfile_path)
             sw.WriteLine("----------- START REC " & Now() & " ---------")
-            Dim textw As String = "Record = " + rec_delay.ToString + " mS /"
-            sw.WriteLine(textw)
+            sw.WriteLine("Record = " + rec_delay.ToString + " mS /")
             ' Column header written once per START REC block; the data lines appended later are
             ' separated by " / ".
             sw.WriteLine(" DD MM YYY /HH MM SS /FLOW1/FLOW2/FLOW3/FLOW4/VALVE1/VALVE2/VALVE3/PUMP1/PUMP2/Bypass1/Bypass2")
@@ -232,9 +231,7 @@ Partial Public Class Form1
 
     Private Sub Timer_time_display_Tick(sender As Object, e As EventArgs) Handles Timer_time_display.Tick
         Dim myTime As DateTime = DateTime.Now
-        Dim mydate As DateTime = DateTime.Now
-        Dim fomat1 As String = "ddd/d/MM/yyyy HH:mm:ss"
-        Label_time.Text = mydate.ToString(fomat1)
+        Label_time.Text = myTime.ToString("ddd/d/MM/yyyy HH:mm:ss")
 
         If recording Then
             ' The display timer can tick more than once per second, so the count advances only
@@ -252,8 +249,7 @@ Partial Public Class Form1
 
                     ' Values are read from the screen at the moment of writing, so the log holds
                     ' what the operator sees.
-                    Dim textw As String = Now() & "  / " & Text_FLOW1.Text & " / " & Text_FLOW2.Text & " / " & Text_FLOW3.Text & " / " & Text_FLOW4.Text & " / " & BunifuGaugeV1.Value & " / " & BunifuGaugeV2.Value & " / " & BunifuGaugeV3.Value & " / " & BunifuGaugeP1.Value & " / " & BunifuGaugeP2.Value & " / " & BunifuGauge_bypass1.Value & " / " & BunifuGauge_bypass2.Value
-                    sw.WriteLine(textw)
+                    sw.WriteLine(Now() & "  / " & Text_FLOW1.Text & " / " & Text_FLOW2.Text & " / " & Text_FLOW3.Text & " / " & Text_FLOW4.Text & " / " & BunifuGaugeV1.Value & " / " & BunifuGaugeV2.Value & " / " & BunifuGaugeV3.Value & " / " & BunifuGaugeP1.Value & " / " & BunifuGaugeP2.Value & " / " & BunifuGauge_bypass1.Value & " / " & BunifuGauge_bypass2.Value)
                     sw.Close()
 
                 Else

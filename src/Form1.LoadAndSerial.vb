@@ -11,15 +11,12 @@ Partial Public Class Form1
         ' GetPortNames gives an empty array when there are no ports. UBound is then -1 and the
         ' loop adds nothing.
         myPort = IO.Ports.SerialPort.GetPortNames()
-        Dim Count As Integer
-        Count = UBound(myPort)
-        Dim i As Integer
-        For i = 0 To Count
+        For i As Integer = 0 To UBound(myPort)
             cmbPort.Items.Add(myPort(i))
         Next
         ' Preselects the first port in the list, when one is listed.
         If cmbPort.Items.Count > 0 Then cmbPort.Text = cmbPort.Items(0)
-        SerialPort1.BaudRate = "9600"
+        SerialPort1.BaudRate = 9600
 
         ' Each box shows the saved setting with the same number suffix. Valves, pumps and bypasses
         ' each have 31 entries, numbered 00 to 30.
@@ -272,7 +269,7 @@ Partial Public Class Form1
     Private Sub btnConnect_Click(sender As Object, e As EventArgs) Handles btnConnect.Click
         Try
             SerialPort1.PortName = cmbPort.Text
-            SerialPort1.BaudRate = "9600"
+            SerialPort1.BaudRate = 9600
             SerialPort1.Parity = IO.Ports.Parity.None
             SerialPort1.StopBits = IO.Ports.StopBits.One
             SerialPort1.DataBits = 8
@@ -336,7 +333,7 @@ Partial Public Class Form1
                     rev_buff(0) = rev_byte
                 ' A carriage return ends the frame. The buffer is handled as it stands, with no
                 ' length check here.
-                Case 13
+                Case Asc(vbCr)
                     Call exec_buff()
                 ' "*" is stored at the current slot, but the pointer does not move forward. A
                 ' later byte would overwrite it unless a carriage return comes first. For a "$"

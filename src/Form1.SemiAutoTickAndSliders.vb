@@ -687,11 +687,11 @@ Partial Public Class Form1
         End If
 
         ' The table holds each bypass at twice the slider's scale: the value is halved for the
-        ' slider and the port, and the gauge shows the slider doubled back. CInt rounds halves to
-        ' even, so table 30 gives slider 15, command "&V415" and gauge 30, while 5 gives slider 2
-        ' and gauge 4, and 7 gives slider 4 and gauge 8. An odd table value is therefore never
-        ' shown or sent as entered.
-        TrackBar_bypass1.Value = CInt(table_bypass1 / 2)
+        ' slider and the port, and the gauge shows the slider doubled back. Storing the half
+        ' rounds halves to even, so table 30 gives slider 15, command "&V415" and gauge 30, while
+        ' 5 gives slider 2 and gauge 4, and 7 gives slider 4 and gauge 8. An odd table value is
+        ' therefore never shown or sent as entered.
+        TrackBar_bypass1.Value = table_bypass1 / 2
         BunifuGauge_bypass1.Value = TrackBar_bypass1.Value * 2
         If SerialPort1.IsOpen Then
             ' The level sent is the halved slider value, not the table value.
@@ -704,7 +704,7 @@ Partial Public Class Form1
 
         ' Same halving as bypass 1 but on channel V5. Table 18 gives slider 9, command "&V509" and
         ' gauge 18.
-        TrackBar_bypass2.Value = CInt(table_bypass2 / 2)
+        TrackBar_bypass2.Value = table_bypass2 / 2
         BunifuGauge_bypass2.Value = TrackBar_bypass2.Value * 2
 
         If SerialPort1.IsOpen Then
