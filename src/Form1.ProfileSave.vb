@@ -1,5 +1,4 @@
 Imports System.IO.Ports
-Imports Microsoft.VisualBasic.CallType
 Partial Public Class Form1
     Inherits Form
 
