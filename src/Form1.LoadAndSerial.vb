@@ -8,12 +8,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' GetPortNames gives an empty array when there are no ports. UBound is then -1 and the
-        ' loop adds nothing.
-        myPort = IO.Ports.SerialPort.GetPortNames()
-        For i As Integer = 0 To UBound(myPort)
-            cmbPort.Items.Add(myPort(i))
-        Next
+        Button_refresh_Click(Me, EventArgs.Empty)
         ' Preselects the first port in the list, when one is listed.
         If cmbPort.Items.Count > 0 Then cmbPort.Text = cmbPort.Items(0)
         SerialPort1.BaudRate = 9600
@@ -291,9 +286,11 @@ Partial Public Class Form1
         End Try
     End Sub
     ''' <summary>
-    ''' Lists the ports again, as Form1_Load does. The typed port name is left as it is.
+    ''' Lists the ports, at start and again on each click. The typed port name is left as it is.
     ''' </summary>
     Private Sub Button_refresh_Click(sender As Object, e As EventArgs) Handles Button_refresh.Click
+        ' GetPortNames gives an empty array when there are no ports. UBound is then -1 and the
+        ' loop adds nothing.
         myPort = IO.Ports.SerialPort.GetPortNames()
         cmbPort.Items.Clear()
         For i As Integer = 0 To UBound(myPort)
